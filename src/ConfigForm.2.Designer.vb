@@ -134,7 +134,7 @@ Partial Class ConfigForm
         Me.Label85.Text = "Длительность наказания"
         'belvifen_ac_zoneguard_bantime
         Me.belvifen_ac_zoneguard_bantime.Location = New Point(185, 49)
-        Me.belvifen_ac_zoneguard_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_zoneguard_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_zoneguard_bantime.Name = "belvifen_ac_zoneguard_bantime"
         Me.belvifen_ac_zoneguard_bantime.Size = New Size(50, 20)
         Me.belvifen_ac_zoneguard_bantime.TabIndex = 1
@@ -359,7 +359,7 @@ Partial Class ConfigForm
         Me.Label93.Text = "Длительность наказания"
         'belvifen_ac_cmdflood_bantime
         Me.belvifen_ac_cmdflood_bantime.Location = New Point(185, 75)
-        Me.belvifen_ac_cmdflood_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cmdflood_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cmdflood_bantime.Name = "belvifen_ac_cmdflood_bantime"
         Me.belvifen_ac_cmdflood_bantime.Size = New Size(50, 20)
         Me.belvifen_ac_cmdflood_bantime.TabIndex = 1

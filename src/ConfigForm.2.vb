@@ -91,7 +91,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_spinh_bantime
         '
         Me.belvifen_ac_spinh_bantime.Location = New System.Drawing.Point(185, 101)
-        Me.belvifen_ac_spinh_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_spinh_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_spinh_bantime.Name = "belvifen_ac_spinh_bantime"
         Me.belvifen_ac_spinh_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_spinh_bantime.TabIndex = 1
@@ -289,7 +289,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_sh_bantime
         '
         Me.belvifen_ac_sh_bantime.Location = New System.Drawing.Point(185, 126)
-        Me.belvifen_ac_sh_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_sh_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_sh_bantime.Name = "belvifen_ac_sh_bantime"
         Me.belvifen_ac_sh_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_sh_bantime.TabIndex = 1
@@ -475,7 +475,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_ns_bantime
         '
         Me.belvifen_ac_ns_bantime.Location = New System.Drawing.Point(185, 101)
-        Me.belvifen_ac_ns_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_ns_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_ns_bantime.Name = "belvifen_ac_ns_bantime"
         Me.belvifen_ac_ns_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_ns_bantime.TabIndex = 1
@@ -670,7 +670,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_cdhack_bantime
         '
         Me.belvifen_ac_cdhack_bantime.Location = New System.Drawing.Point(185, 101)
-        Me.belvifen_ac_cdhack_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cdhack_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cdhack_bantime.Name = "belvifen_ac_cdhack_bantime"
         Me.belvifen_ac_cdhack_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_cdhack_bantime.TabIndex = 1
@@ -814,7 +814,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_ffx_bantime
         '
         Me.belvifen_ac_ffx_bantime.Location = New System.Drawing.Point(185, 75)
-        Me.belvifen_ac_ffx_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_ffx_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_ffx_bantime.Name = "belvifen_ac_ffx_bantime"
         Me.belvifen_ac_ffx_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_ffx_bantime.TabIndex = 1
@@ -945,7 +945,7 @@ Partial Public Class ConfigForm
         'belvifen_ac_cheatlist_bantime
         '
         Me.belvifen_ac_cheatlist_bantime.Location = New System.Drawing.Point(185, 49)
-        Me.belvifen_ac_cheatlist_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cheatlist_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cheatlist_bantime.Name = "belvifen_ac_cheatlist_bantime"
         Me.belvifen_ac_cheatlist_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_cheatlist_bantime.TabIndex = 1

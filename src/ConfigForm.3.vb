@@ -100,7 +100,7 @@ Partial Public Class ConfigForm
         Me.Label52.Text = "Длительность наказания"
         'belvifen_ac_cheatsay_bantime
         Me.belvifen_ac_cheatsay_bantime.Location = New System.Drawing.Point(185, 75)
-        Me.belvifen_ac_cheatsay_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cheatsay_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cheatsay_bantime.Name = "belvifen_ac_cheatsay_bantime"
         Me.belvifen_ac_cheatsay_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_cheatsay_bantime.TabIndex = 1
@@ -190,7 +190,7 @@ Partial Public Class ConfigForm
         Me.Label56.Text = "Длительность наказания"
         'belvifen_ac_cheatnames_bantime
         Me.belvifen_ac_cheatnames_bantime.Location = New System.Drawing.Point(185, 49)
-        Me.belvifen_ac_cheatnames_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cheatnames_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cheatnames_bantime.Name = "belvifen_ac_cheatnames_bantime"
         Me.belvifen_ac_cheatnames_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_cheatnames_bantime.TabIndex = 1
@@ -343,7 +343,7 @@ Partial Public Class ConfigForm
         Me.Label75.Text = "Длительность наказания"
         'belvifen_ac_bhop_bantime
         Me.belvifen_ac_bhop_bantime.Location = New System.Drawing.Point(185, 75)
-        Me.belvifen_ac_bhop_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_bhop_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_bhop_bantime.Name = "belvifen_ac_bhop_bantime"
         Me.belvifen_ac_bhop_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_bhop_bantime.TabIndex = 1
@@ -543,7 +543,7 @@ Partial Public Class ConfigForm
         Me.Label69.Text = "Длительность наказания"
         'belvifen_ac_cheatkey_bantime
         Me.belvifen_ac_cheatkey_bantime.Location = New System.Drawing.Point(185, 115)
-        Me.belvifen_ac_cheatkey_bantime.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.belvifen_ac_cheatkey_bantime.Maximum = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.belvifen_ac_cheatkey_bantime.Name = "belvifen_ac_cheatkey_bantime"
         Me.belvifen_ac_cheatkey_bantime.Size = New System.Drawing.Size(50, 20)
         Me.belvifen_ac_cheatkey_bantime.TabIndex = 15

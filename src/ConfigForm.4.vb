@@ -57,6 +57,92 @@ Partial Public Class ConfigForm
     Friend WithEvents belvifen_ac_cheatkey_keylist As System.Windows.Forms.Button
     Friend WithEvents Menu_Wizard As System.Windows.Forms.ToolStripMenuItem
 
+    ''' <summary>
+    ''' Lines of addons/amxmodx/configs/belvifen_ac.cfg as ReadConfig last read them.
+    ''' </summary>
+    Dim ConfigLines As String()
+    Dim ConfigFile As String = IO.Path.Combine("addons", "amxmodx", "configs", "belvifen_ac.cfg")
+    Dim PluginsFile As String = IO.Path.Combine("addons", "amxmodx", "configs", "plugins.ini")
+    ''' <summary>
+    ''' The plugins.ini line for each entry of plugin_status; Отсутствует has none.
+    ''' </summary>
+    Dim PluginLines As String() = New String() {Nothing, ";belvifen_ac.amxx", "belvifen_ac.amxx", "belvifen_ac.amxx debug", "belvifen_ac.amxx paused"}
+
+    Private Sub ConfigForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Loader.Show()
+        BELVIFEN_ACC_Load()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the settings file, then runs every section loader in the order of the tabs.
+    ''' </summary>
+    Private Sub ReadConfig()
+        If Not IO.File.Exists(ConfigFile) Then
+            MessageBox.Show("Не найден файл настроек плагина:" & vbCrLf & IO.Path.GetFullPath(ConfigFile), "Ошибка загрузки", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        ConfigLines = IO.File.ReadAllLines(ConfigFile)
+        GeneralLoad()
+        MySQLLoad()
+        FastFireLoad()
+        SpinHackLoad()
+        SpeedHackLoad()
+        NameSpamLoad()
+        CDHackLoad()
+        FFXLoad()
+        CheatsListLoad()
+        CheatSayLoad()
+        CheatNamesLoad()
+        BunnyHopLoad()
+        CheatKeyLoad()
+        SilentActLoad()
+        CVarGuardLoad()
+        GrenadeFixLoad()
+        ZoneGuardLoad()
+        FastPSLoad()
+        FilesCheckLoad()
+        CMDFloodLoad()
+        WHGuardLoad()
+    End Sub
+
+    ''' <summary>
+    ''' Splits a cvar line into its name and the rest of the line.
+    ''' </summary>
+    Private Function CvarLine(ByVal Line As String) As String()
+        Return Line.Trim.Split(New Char() {" "c, ControlChars.Tab}, 2)
+    End Function
+
+    ''' <summary>
+    ''' The value written after Name in the settings file, without quotes, or Nothing when the file
+    ''' lacks the name.
+    ''' </summary>
+    Private Function Read(ByVal Name As String) As String
+        For Each Line As String In ConfigLines
+            Dim Parts As String() = CvarLine(Line)
+            If Parts.Length = 2 AndAlso Parts(0) = Name Then Return Parts(1).Trim.Trim(""""c)
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub MenuPluginStatus_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuPluginStatus.Click
+        MenuPluginStatus.Checked = Not MenuPluginStatus.Checked
+        My.Settings.plugin_status = If(MenuPluginStatus.Checked, 1, 0)
+    End Sub
+
+    Private Sub MenuPluginCompat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuPluginCompat.Click
+        MenuPluginCompat.Checked = Not MenuPluginCompat.Checked
+        My.Settings.plugin_compat = If(MenuPluginCompat.Checked, 1, 0)
+    End Sub
+
+    Private Sub About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles About.Click
+        MessageBox.Show("[BELVIFEN-AC] Configurator" & vbCrLf & "Версия " & ACCVer & " от " & ACCDate & vbCrLf & _
+                        "Работает с плагином версии " & ACCompatVers, "О программе", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub Menu_Wizard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Wizard.Click
+        WizardForm.Show()
+    End Sub
+
     Private Sub BELVIFEN_ACC_Load()
         ' Appends to the current title, so running this load more than once repeats the version
         ' text.

@@ -3,6 +3,104 @@ Partial Public Class ConfigForm
 
 #Region "Subfunctions"
 #Region "Begin Loading"
+#Region "Shared Settings Loading"
+    ''' <summary>
+    ''' The Общее tab: four text settings and two lists whose stored value is the list index.
+    ''' </summary>
+    Private Sub GeneralLoad()
+        Loader.Progress.Value = 2
+        Loader.Progress.Update()
+        On Error Resume Next
+
+        belvifen_ac_mypunishment.Text = CStr(Read("belvifen_ac_mypunishment"))
+        belvifen_ac_site.Text = CStr(Read("belvifen_ac_site"))
+        belvifen_ac_hudpunish.Text = CStr(Read("belvifen_ac_hudpunish"))
+        belvifen_ac_hudwarning.Text = CStr(Read("belvifen_ac_hudwarning"))
+
+        Select Case Read("belvifen_ac_amxbanstype")
+            Case 1
+                belvifen_ac_amxbanstype.SelectedIndex = 1
+            Case 2
+                belvifen_ac_amxbanstype.SelectedIndex = 2
+            Case Else
+                belvifen_ac_amxbanstype.SelectedIndex = 0
+        End Select
+
+        Select Case Read("belvifen_ac_logtype")
+            Case 1
+                belvifen_ac_logtype.SelectedIndex = 1
+            Case 2
+                belvifen_ac_logtype.SelectedIndex = 2
+            Case Else
+                belvifen_ac_logtype.SelectedIndex = 0
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The MySQL tab holds only the four connection settings.
+    ''' </summary>
+    Private Sub MySQLLoad()
+        Loader.Progress.Value = 4
+        Loader.Progress.Update()
+        On Error Resume Next
+
+        belvifen_ac_sql_host.Text = CStr(Read("belvifen_ac_sql_host"))
+        belvifen_ac_sql_db.Text = CStr(Read("belvifen_ac_sql_db"))
+        belvifen_ac_sql_user.Text = CStr(Read("belvifen_ac_sql_user"))
+        belvifen_ac_sql_pass.Text = CStr(Read("belvifen_ac_sql_pass"))
+    End Sub
+
+    ''' <summary>
+    ''' Fast fire section: one numeric threshold, max, before the usual ban controls.
+    ''' </summary>
+    Private Sub FastFireLoad()
+        Loader.Progress.Value = 6
+        Loader.Progress.Update()
+        On Error Resume Next
+
+        If Read("belvifen_ac_ff") = 1 Then
+            belvifen_ac_ff.Checked = True
+        Else
+            belvifen_ac_ff.Checked = False
+        End If
+
+        belvifen_ac_ff_max.Value = Read("belvifen_ac_ff_max")
+
+        Select Case Read("belvifen_ac_ff_bantype")
+            Case 0
+                belvifen_ac_ff_bantype.SelectedIndex = 1
+            Case 1
+                belvifen_ac_ff_bantype.SelectedIndex = 2
+            Case 2
+                belvifen_ac_ff_bantype.SelectedIndex = 3
+            Case 3
+                belvifen_ac_ff_bantype.SelectedIndex = 4
+            Case 4
+                belvifen_ac_ff_bantype.SelectedIndex = 5
+            Case 5
+                belvifen_ac_ff_bantype.SelectedIndex = 6
+            Case Else
+                belvifen_ac_ff_bantype.SelectedIndex = 0
+        End Select
+
+        belvifen_ac_ff_bantime.Value = Read("belvifen_ac_ff_bantime")
+
+        Select Case Read("belvifen_ac_ff_bansay")
+            Case 0
+                belvifen_ac_ff_bansay.SelectedIndex = 0
+            Case 1
+                belvifen_ac_ff_bansay.SelectedIndex = 1
+            Case 2
+                belvifen_ac_ff_bansay.SelectedIndex = 2
+            Case Else
+                belvifen_ac_ff_bansay.SelectedIndex = 0
+        End Select
+
+        BanTimes.Add(belvifen_ac_ff_bantime)
+        BanTypes.Add(belvifen_ac_ff_bantype)
+        BanSays.Add(belvifen_ac_ff_bansay)
+    End Sub
+#End Region
 #Region "Aimbot Check Section Loading"
     ''' <summary>
     ''' Fills the spin hack controls from the saved settings and registers its three ban controls in

@@ -236,6 +236,21 @@ Partial Public Class ConfigForm
 
 #End Region
 
+#Region "Files Check"
+
+    Private Sub FilesCheckLoad()
+        Loader.Progress.Value = 37
+        Loader.Progress.Update()
+        On Error Resume Next
+        If Read("belvifen_ac_filescheck") = 1 Then
+            belvifen_ac_filescheck.Checked = True
+        Else
+            belvifen_ac_filescheck.Checked = False
+        End If
+    End Sub
+
+#End Region
+
 #Region "CMD Flood"
 
     Private Sub CMDFloodLoad()
@@ -308,7 +323,7 @@ Partial Public Class ConfigForm
 #End Region
 
 #Region "Check Update & Download"
-    Private Sub UpdateCheck_Click()
+    Private Sub UpdateCheck_Click() Handles UpdateCheck.Click
         Try
             Dim XDoc As New Xml.XPath.XPathDocument("http://dev.anticheat.example/belvifen_ac.xml")
             ServerPluginVer = XDoc.CreateNavigator.SelectSingleNode("data/belvifen_ac/@ver").Value
@@ -323,7 +338,7 @@ Partial Public Class ConfigForm
         End Try
     End Sub
 
-    Private Sub Download_Click()
+    Private Sub Download_Click() Handles Download.Click
         Dim Download As New System.Net.WebClient
         SaveFile.FileName = "belvifen_anticheat.rar"
         SaveFile.InitialDirectory = IO.Directory.GetCurrentDirectory
@@ -341,7 +356,7 @@ Partial Public Class ConfigForm
     End Sub
 #End Region
 
-    Private Sub CheckUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdate.Click
         Dim Download As New System.Net.WebClient
         If ServerPluginVer = Nothing Then
             Try
@@ -376,7 +391,7 @@ Partial Public Class ConfigForm
         End If
     End Sub
 
-    Private Sub ReOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_ReOpen.Click
         ReadConfig()
         '************ Loading Status ************
         StatusLoad()

@@ -44,4 +44,42 @@ Partial Public Class ConfigForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The plugin_status index that a plugins.ini line gives the plug-in, or 0 when the line does
+    ''' not name it. A "; comment" after the name is no flag.
+    ''' </summary>
+    Private Function PluginLineStatus(ByVal Line As String) As Integer
+        Dim Words As String() = Line.Trim.TrimStart(";"c).Split(";"c)(0).Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+        If Words.Length = 0 OrElse Words(0).ToLower <> "belvifen_ac.amxx" Then Return 0
+        If Line.Trim.StartsWith(";") Then Return 1
+        If Words.Length > 1 AndAlso Words(1).ToLower = "debug" Then Return 3
+        If Words.Length > 1 AndAlso Words(1).ToLower = "paused" Then Return 4
+        Return 2
+    End Function
+
+    Private Sub StatusLoad()
+        plugin_status.SelectedIndex = -1
+        If My.Settings.plugin_status = 1 Then
+            Dim Status As Integer = 0
+            If IO.File.Exists(PluginsFile) Then
+                For Each Line As String In IO.File.ReadAllLines(PluginsFile)
+                    Status = PluginLineStatus(Line)
+                    If Status > 0 Then Exit For
+                Next
+            End If
+            plugin_status.SelectedIndex = Status
+        End If
+
+        plugin_compat.Text = "<Не определено>"
+        Dim PluginFile As String = IO.Path.Combine("addons", "amxmodx", "plugins", "belvifen_ac.amxx")
+        If My.Settings.plugin_compat = 1 AndAlso IO.File.Exists(PluginFile) Then
+            Dim Hash As String = BitConverter.ToString(MD5.Create.ComputeHash(IO.File.ReadAllBytes(PluginFile))).Replace("-", "").ToLower
+            If Array.Exists(NeedMD5, Function(Need) String.Equals(Need, Hash, StringComparison.OrdinalIgnoreCase)) Then
+                plugin_compat.Text = "Совместим"
+            Else
+                plugin_compat.Text = "Не совместим (нужна " & ACCompatVers & ")"
+            End If
+        End If
+    End Sub
+
 End Class

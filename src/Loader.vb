@@ -1,0 +1,2 @@
+Public Class Loader
+End Class
