@@ -9,9 +9,10 @@ Public MustInherit Class Stand
     Protected Const ConfigFile As String = "addons/amxmodx/configs/belvifen_ac.cfg"
     Protected Const PluginsFile As String = "addons/amxmodx/configs/plugins.ini"
 
+    Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
     Protected Sub New()
         Dim Source As String = IO.Path.Combine(Here, "cstrike")
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         For Each File As String In IO.Directory.GetFiles(Source, "*", IO.SearchOption.AllDirectories)
             Dim Target As String = Folder & File.Substring(Source.Length)
             IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Target))
@@ -46,5 +47,7 @@ Public MustInherit Class Stand
         Next
         Global.Config.My.MySettings.Default.plugin_status = 1
         Global.Config.My.MySettings.Default.plugin_compat = 1
+        Environment.CurrentDirectory = Here
+        IO.Directory.Delete(Folder, True)
     End Sub
 End Class
