@@ -62,11 +62,6 @@ Partial Public Class ConfigForm
     ''' </summary>
     Dim ConfigLines As String()
     Dim ConfigFile As String = IO.Path.Combine("addons", "amxmodx", "configs", "belvifen_ac.cfg")
-    Dim PluginsFile As String = IO.Path.Combine("addons", "amxmodx", "configs", "plugins.ini")
-    ''' <summary>
-    ''' The plugins.ini line for each entry of plugin_status; Отсутствует has none.
-    ''' </summary>
-    Dim PluginLines As String() = New String() {Nothing, ";belvifen_ac.amxx", "belvifen_ac.amxx", "belvifen_ac.amxx debug", "belvifen_ac.amxx paused"}
 
     Private Sub ConfigForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Loader.Show()

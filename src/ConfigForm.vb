@@ -24,6 +24,11 @@ Partial Public Class ConfigForm
     ''' compare.
     ''' </summary>
     Dim NeedMD5 As String() = New String() {"C85CDF9C879AC5C8E2E088781E2795E7", "5ABD4AEB566BD5B60E47FB82796F01F2"}
+    Dim PluginsFile As String = IO.Path.Combine("addons", "amxmodx", "configs", "plugins.ini")
+    ''' <summary>
+    ''' The plugins.ini line for each entry of plugin_status; Отсутствует has none.
+    ''' </summary>
+    Dim PluginLines As String() = New String() {Nothing, ";belvifen_ac.amxx", "belvifen_ac.amxx", "belvifen_ac.amxx debug", "belvifen_ac.amxx paused"}
 
     Sub New()
 
