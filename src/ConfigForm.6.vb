@@ -230,8 +230,8 @@ Partial Public Class ConfigForm
         Else
             belvifen_ac_fastps.Checked = False
         End If
-        belvifen_ac_fastps_ed.Value = CDec(Replace(CStr(Read("belvifen_ac_fastps_ed")), ".", ","))
-        belvifen_ac_fastps_sd.Value = CDec(Replace(CStr(Read("belvifen_ac_fastps_sd")), ".", ","))
+        belvifen_ac_fastps_ed.Value = Decimal.Parse(Read("belvifen_ac_fastps_ed"), Globalization.CultureInfo.InvariantCulture)
+        belvifen_ac_fastps_sd.Value = Decimal.Parse(Read("belvifen_ac_fastps_sd"), Globalization.CultureInfo.InvariantCulture)
     End Sub
 
 #End Region
@@ -262,7 +262,7 @@ Partial Public Class ConfigForm
         Else
             belvifen_ac_cmdflood.Checked = False
         End If
-        belvifen_ac_cmdflood_checktime.Value = CDec(Replace(CStr(Read("belvifen_ac_cmdflood_checktime")), ".", ","))
+        belvifen_ac_cmdflood_checktime.Value = Decimal.Parse(Read("belvifen_ac_cmdflood_checktime"), Globalization.CultureInfo.InvariantCulture)
         Select Case Read("belvifen_ac_cmdflood_bantype")
             Case 0
                 belvifen_ac_cmdflood_bantype.SelectedIndex = 1
@@ -364,6 +364,7 @@ Partial Public Class ConfigForm
                 ServerConfigVer = UpdateXDoc.CreateNavigator.SelectSingleNode("data/belvifen_ac_conf/@ver").Value
             Catch
                 MessageBox.Show("Нет связи с сервером.", "Ошибка обновления", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
         End If
         If ACCVer = ServerConfigVer Then

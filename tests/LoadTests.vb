@@ -28,6 +28,19 @@ Public Class LoadTests
     End Sub
 
     <Fact>
+    Public Sub FractionsLoadUnderADotCulture()
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+        Try
+            Dim Form = StartForm()
+            Assert.Equal(0.35D, Form.belvifen_ac_fastps_ed.Value)
+            Assert.Equal(0.5D, Form.belvifen_ac_cmdflood_checktime.Value)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EveryTipLabelHasATip()
         Dim Form = StartForm()
 
