@@ -147,7 +147,7 @@ Partial Public Class ConfigForm
         Loader.Progress.Invalidate()
         Loader.Text = "Загрузка... Конфигурация"
         ' Loading order: configuration, tips, status, then program settings. SettingsLoad is last
-        ' because it sets the bar to 100.
+        ' because it fills the bar.
         ReadConfig()
         Loader.Text = "Загрузка... Подсказки"
         Loader.Progress.Update()
@@ -185,9 +185,9 @@ Partial Public Class ConfigForm
             Me.MenuPluginStatus.Checked = False
         End If
 
-        ' Jumps straight to 100 regardless of earlier progress, which marks loading as complete.
-        ' This assumes the bar's Maximum is 100.
-        Loader.Progress.Value = 100
+        ' Jumps straight to the bar's Maximum regardless of earlier progress, which marks loading
+        ' as complete.
+        Loader.Progress.Value = Loader.Progress.Maximum
         Loader.Progress.Update()
 
     End Sub

@@ -55,11 +55,11 @@ Partial Public Class ConfigForm
         Else
             belvifen_ac_cheatkey_immun.Checked = False
         End If
-        belvifen_ac_cheatkey_flagimmun.Text = CStr(Read("belvifen_ac_cheatkey_flagimmun"))
+        belvifen_ac_cheatkey_flagimmun.Text = Read("belvifen_ac_cheatkey_flagimmun")
         belvifen_ac_cheatkey_warn.Value = CDec(Read("belvifen_ac_cheatkey_warn"))
         belvifen_ac_cheatkey_rebind.Value = CDec(Read("belvifen_ac_cheatkey_rebind"))
         belvifen_ac_cheatkey_bantime.Value = CDec(Read("belvifen_ac_cheatkey_bantime"))
-        belvifen_ac_cheatkey_hud.Text = CStr(Read("belvifen_ac_cheatkey_hud"))
+        belvifen_ac_cheatkey_hud.Text = Read("belvifen_ac_cheatkey_hud")
         Select Case Read("belvifen_ac_cheatkey_bantype")
             Case 0
                 belvifen_ac_cheatkey_bantype.SelectedIndex = 1
@@ -339,14 +339,13 @@ Partial Public Class ConfigForm
     End Sub
 
     Private Sub Download_Click() Handles Download.Click
-        Dim Download As New System.Net.WebClient
+        Dim Client As New System.Net.WebClient
         SaveFile.FileName = "belvifen_anticheat.rar"
         SaveFile.InitialDirectory = IO.Directory.GetCurrentDirectory
         SaveFile.Filter = "Архив (*.rar;*.zip;*.7z)|*.rar;*.zip;*.7z"
-        Dim Result As DialogResult = SaveFile.ShowDialog()
-        If Result = DialogResult.OK Then
+        If SaveFile.ShowDialog() = DialogResult.OK Then
             Try
-                Download.DownloadFile(ServerPluginLink, SaveFile.FileName)
+                Client.DownloadFile(ServerPluginLink, SaveFile.FileName)
             Catch
                 MessageBox.Show("Ошибка при скачивании архива." & vbCrLf & _
                                 "Возможно, нет связи с сервером.", "Download Error", _
@@ -357,7 +356,7 @@ Partial Public Class ConfigForm
 #End Region
 
     Private Sub CheckUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUpdate.Click
-        Dim Download As New System.Net.WebClient
+        Dim Client As New System.Net.WebClient
         If ServerPluginVer = Nothing Then
             Try
                 Dim UpdateXDoc As New Xml.XPath.XPathDocument("http://dev.anticheat.example/belvifen_ac.xml")
@@ -370,18 +369,15 @@ Partial Public Class ConfigForm
         If ACCVer = ServerConfigVer Then
             MessageBox.Show("Вы используете последнию версию программы!", "Обновление не требуется", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            Dim Update As DialogResult
-            Update = MessageBox.Show("На данный момент доступна версия " & ServerConfigVer & vbCrLf _
+            If MessageBox.Show("На данный момент доступна версия " & ServerConfigVer & vbCrLf _
              & "Вы используете " & ACCVer & " версию." & vbCrLf & "Скачать последнюю версию программы?", _
-             "Доступна новая версия", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If Update = DialogResult.Yes Then
+             "Доступна новая версия", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 SaveFile.FileName = "csfac_configurator.rar"
                 SaveFile.InitialDirectory = IO.Directory.GetCurrentDirectory
                 SaveFile.Filter = "Архив (*.rar;*.zip;*.7z)|*.rar;*.zip;*.7z"
-                Dim Result As DialogResult = SaveFile.ShowDialog()
-                If Result = DialogResult.OK Then
+                If SaveFile.ShowDialog() = DialogResult.OK Then
                     Try
-                        Download.DownloadFile("http://files.anticheat.example/dev/Anti-Cheat/csfac_configurator.rar", SaveFile.FileName)
+                        Client.DownloadFile("http://files.anticheat.example/dev/Anti-Cheat/csfac_configurator.rar", SaveFile.FileName)
                     Catch
                         MessageBox.Show("Ошибка при скачивании архива." & vbCrLf & _
                                         "Возможно нет связи с сервером.", "Download Error", _

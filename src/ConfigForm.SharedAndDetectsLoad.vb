@@ -12,10 +12,10 @@ Partial Public Class ConfigForm
         Loader.Progress.Update()
         On Error Resume Next
 
-        belvifen_ac_mypunishment.Text = CStr(Read("belvifen_ac_mypunishment"))
-        belvifen_ac_site.Text = CStr(Read("belvifen_ac_site"))
-        belvifen_ac_hudpunish.Text = CStr(Read("belvifen_ac_hudpunish"))
-        belvifen_ac_hudwarning.Text = CStr(Read("belvifen_ac_hudwarning"))
+        belvifen_ac_mypunishment.Text = Read("belvifen_ac_mypunishment")
+        belvifen_ac_site.Text = Read("belvifen_ac_site")
+        belvifen_ac_hudpunish.Text = Read("belvifen_ac_hudpunish")
+        belvifen_ac_hudwarning.Text = Read("belvifen_ac_hudwarning")
 
         Select Case Read("belvifen_ac_amxbanstype")
             Case 1
@@ -44,10 +44,10 @@ Partial Public Class ConfigForm
         Loader.Progress.Update()
         On Error Resume Next
 
-        belvifen_ac_sql_host.Text = CStr(Read("belvifen_ac_sql_host"))
-        belvifen_ac_sql_db.Text = CStr(Read("belvifen_ac_sql_db"))
-        belvifen_ac_sql_user.Text = CStr(Read("belvifen_ac_sql_user"))
-        belvifen_ac_sql_pass.Text = CStr(Read("belvifen_ac_sql_pass"))
+        belvifen_ac_sql_host.Text = Read("belvifen_ac_sql_host")
+        belvifen_ac_sql_db.Text = Read("belvifen_ac_sql_db")
+        belvifen_ac_sql_user.Text = Read("belvifen_ac_sql_user")
+        belvifen_ac_sql_pass.Text = Read("belvifen_ac_sql_pass")
     End Sub
 
     ''' <summary>
