@@ -219,7 +219,7 @@ Partial Public Class ConfigForm
 
 #End Region
 
-#Region "FastPickupShit Guard"
+#Region "Fast Pistol Shots Guard"
 
     Private Sub FastPSLoad()
         Loader.Progress.Value = 36
